@@ -49,7 +49,7 @@ Partial Class admin_passwordresetportal_securitygroups_editadsg
         Else
             For Each dr As DataRow In dt.Rows
                 SecurityGroupName.Text = Web.HttpUtility.HtmlEncode(dr("SecurityGroupName").ToString)
-                Description.Text = Web.HttpUtility.HtmlEncode(dr("Description").ToString)
+                Description.Text = dr("Description").ToString
                 ADDomain.Text = Web.HttpUtility.HtmlEncode(dr("ADDomainNetBIOS"))
             Next
         End If

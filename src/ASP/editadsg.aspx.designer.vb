@@ -11,6 +11,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope>
     Public Class admin_passwordresetportal_securitygroups_editadsg_aspx
         Inherits Global.admin_passwordresetportal_securitygroups_editadsg
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
         Private Shared __fileDependencies As Object
