@@ -33,7 +33,7 @@ http {
   }
 }
 CONF
-fastcgi-mono-server4 /applications=/:"$root" /socket=unix:"$run/mono.sock" &
+fastcgi-mono-server4 /applications=/:"$root" /socket=unix /filename="$run/mono.sock" &
 mono=$!
 nginx -c "$run/nginx.conf" -g "daemon off;" &
 web=$!
