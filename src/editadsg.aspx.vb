@@ -63,7 +63,7 @@ Partial Class admin_passwordresetportal_securitygroups_editadsg
     End Sub
 
     Protected Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
-        PasswordResetPortal.SecurityGroup.UpdateSecurityGroup(CInt(Session("SecurityGroupID")), SecurityGroupName.Text, Description.Text, True)
+        PasswordResetPortal.SecurityGroup.UpdateSecurityGroup(CInt(Session("SecurityGroupID")), Web.HttpUtility.HtmlDecode(SecurityGroupName.Text), Description.Text, True)
         Response.Redirect("default.aspx")
     End Sub
 

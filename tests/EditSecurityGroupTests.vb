@@ -91,6 +91,7 @@ Public Class EditSecurityGroupTests
         Assert.Equal(Typed, DescriptionValue(Page))
         PostBack(Page, "SaveButton", DescriptionValue(Page))
         Assert.Equal(Typed, Site.Sql("SELECT Description FROM SecurityGroups WHERE SecurityGroupID = 5"))
+        Assert.Contains("'R&D'", Site.Sql("SELECT Description FROM Auditing ORDER BY AuditID DESC LIMIT 1"))
     End Sub
 
 End Class
