@@ -34,7 +34,6 @@ Partial Class admin_passwordresetportal_securitygroups_editadsg
 
     Sub PopulateFields()
 
-        Dim SQL As String = ""
         Dim dt As New DataTable
 
         ' QuerySecurityGroups takes an array, so the single ID is wrapped.
@@ -42,7 +41,7 @@ Partial Class admin_passwordresetportal_securitygroups_editadsg
         dt = PasswordResetPortal.SecurityGroup.QuerySecurityGroups(sgID)
 
         If dt.Rows.Count = 0 Then
-            System.Web.HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString
+            System.Web.HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name
             ' Passing False does not end the response, so disposal and the rest of Page_Load still
             ' run.
             Response.Redirect("/error/recordnotfound.aspx", False)
