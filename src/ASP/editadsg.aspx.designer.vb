@@ -516,10 +516,8 @@ Namespace ASP
             Dim saveLink As LinkButton
             Dim betweenButtonsText As LiteralControl
             Dim parser As IParserAccessor
-            Dim size As Unit = New Unit(100.0, UnitType.Percentage)
-            panel.Width = size
-            size = New Unit(100.0, UnitType.Percentage)
-            panel.Height = size
+            panel.Width = New Unit(100.0, UnitType.Percentage)
+            panel.Height = New Unit(100.0, UnitType.Percentage)
             panel.CssClass = "mainPanel"
             containerText = Me.__BuildControl__control9()
             parser = panel
